@@ -1,0 +1,2 @@
+Public Class info
+End Class
