@@ -120,7 +120,7 @@ Public Class Elenco
             'vede se è stato criptato
             If cript_file(path_file_tmp) = False Then
                 'errore nella criptazione
-                My.Computer.FileSystem.DeleteFile(path_file_tmp, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                FileIO.FileSystem.DeleteFile(path_file_tmp, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
                 Form1.file.Text = ""
                 MsgBox("Err.2 - Elaborazione File, Operazione Annullata!!", MsgBoxStyle.Information, "Info")
                 Exit Sub
@@ -130,7 +130,7 @@ Public Class Elenco
         System.IO.File.Copy(path_file_tmp, path_file, True)
         'elimina il file temporaneo
         If My.Computer.FileSystem.FileExists(perc_file_tmp) Then
-            My.Computer.FileSystem.DeleteFile(perc_file_tmp, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            FileIO.FileSystem.DeleteFile(perc_file_tmp, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         End If
     End Sub
 #End Region

@@ -151,7 +151,7 @@ Public Class Form1
                 MsgBox("File non Creato", MsgBoxStyle.Information, "Info")
                 ' If encryption fails, the file is deleted so that no unencrypted file is left
                 ' under the chosen name.
-                My.Computer.FileSystem.DeleteFile(perc + "\" + nome_file, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc + "\" + nome_file, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
 
                 Return "no_creato"
             Else
@@ -159,7 +159,7 @@ Public Class Form1
             End If
         Catch ex As Exception
             MsgBox("File non Creato, operazione annullata " + ex.Message, MsgBoxStyle.Information, "Info")
-            My.Computer.FileSystem.DeleteFile(perc + "\" + nome_file, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc + "\" + nome_file, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
             Return "no_creato"
 
         End Try
@@ -823,7 +823,7 @@ Public Class Form1
         file.Text = ""
         ReDim array_linee_file(0)
         If My.Computer.FileSystem.FileExists(perc_file_tmp) Then
-            My.Computer.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         End If
         If verifica_form_aperto("Elenco") Then
             Elenco.Close()
@@ -914,7 +914,7 @@ Public Class Form1
 
         ' Removes a temp file left behind by an earlier run.
         If My.Computer.FileSystem.FileExists(perc_file_tmp) Then
-            My.Computer.FileSystem.DeleteFile(Module1.perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(Module1.perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         End If
 
         If My.Application.CommandLineArgs.Count > 0 Then
@@ -1153,7 +1153,7 @@ Public Class Form1
         ' Each menu action that reads the exercise file removes perc_file_tmp afterwards, so it
         ' does not stay on disk between actions.
         If My.Computer.FileSystem.FileExists(perc_file_tmp) Then
-            My.Computer.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         End If
     End Sub
 
@@ -1179,7 +1179,7 @@ Public Class Form1
             End If
 
             If My.Computer.FileSystem.FileExists(perc_file_tmp) Then
-                My.Computer.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
             End If
 
         End If
@@ -1206,7 +1206,7 @@ Public Class Form1
 
             End If
             If My.Computer.FileSystem.FileExists(perc_file_tmp) Then
-                My.Computer.FileSystem.DeleteFile(Module1.perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(Module1.perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
             End If
         End If
     End Sub
@@ -1225,7 +1225,7 @@ Public Class Form1
             Elenco.Show()
         End If
         If My.Computer.FileSystem.FileExists(perc_file_tmp) Then
-            My.Computer.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
 
         End If
     End Sub
@@ -1233,7 +1233,7 @@ Public Class Form1
     Private Sub EsercizioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EsercizioToolStripMenuItem.Click
         apri_esercizio()
         If My.Computer.FileSystem.FileExists(perc_file_tmp) Then
-            My.Computer.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         End If
     End Sub
 
@@ -1250,7 +1250,7 @@ Public Class Form1
                 pre_ins_parola()
                 default_obj()
                 If My.Computer.FileSystem.FileExists(perc_file_tmp) Then
-                    My.Computer.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                    Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc_file_tmp, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                 End If
             End If
         End If
