@@ -909,6 +909,9 @@ Public Class Form1
         default_obj()
         ' Shown modally, so the name fields below are read only after the login form has closed.
         login.ShowDialog()
+        If modo_docente Then
+            modo_start_programma(False)
+        End If
         n_utente.Text = nome_utente
         Me.Text = softw + " " + vers + " - ALUNNO: " + dati_utente
 

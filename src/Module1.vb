@@ -14,6 +14,7 @@ Module Module1
     Public firma_no_cript As String = "#ANALISI GRAMMATICALE NOME#"
     Public ext As String = ".agn"
     Public fine_lavoro As Boolean = False
+    Public modo_docente As Boolean = False
     Public nome_utente As String = ""
     Public dati_utente As String = ""
     Public softw As String = "Analisi Grammaticale Nome"

@@ -26,6 +26,7 @@ Partial Class login
         Me.nome = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.cognome = New System.Windows.Forms.TextBox()
+        Me.docente = New System.Windows.Forms.CheckBox()
         Me.entra = New System.Windows.Forms.Button()
         Me.esci = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -62,20 +63,29 @@ Partial Class login
         Me.cognome.Size = New System.Drawing.Size(180, 20)
         Me.cognome.TabIndex = 3
         '
+        'docente
+        '
+        Me.docente.AutoSize = True
+        Me.docente.Location = New System.Drawing.Point(80, 64)
+        Me.docente.Name = "docente"
+        Me.docente.Size = New System.Drawing.Size(67, 17)
+        Me.docente.TabIndex = 4
+        Me.docente.Text = "Docente"
+        '
         'entra
         '
-        Me.entra.Location = New System.Drawing.Point(80, 70)
+        Me.entra.Location = New System.Drawing.Point(80, 90)
         Me.entra.Name = "entra"
         Me.entra.Size = New System.Drawing.Size(85, 25)
-        Me.entra.TabIndex = 4
+        Me.entra.TabIndex = 5
         Me.entra.Text = "Entra"
         '
         'esci
         '
-        Me.esci.Location = New System.Drawing.Point(175, 70)
+        Me.esci.Location = New System.Drawing.Point(175, 90)
         Me.esci.Name = "esci"
         Me.esci.Size = New System.Drawing.Size(85, 25)
-        Me.esci.TabIndex = 5
+        Me.esci.TabIndex = 6
         Me.esci.Text = "Esci"
         '
         'login
@@ -83,9 +93,10 @@ Partial Class login
         Me.AcceptButton = Me.entra
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(274, 107)
+        Me.ClientSize = New System.Drawing.Size(274, 127)
         Me.Controls.Add(Me.esci)
         Me.Controls.Add(Me.entra)
+        Me.Controls.Add(Me.docente)
         Me.Controls.Add(Me.cognome)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.nome)
@@ -105,6 +116,7 @@ Partial Class login
     Friend WithEvents nome As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents cognome As System.Windows.Forms.TextBox
+    Friend WithEvents docente As System.Windows.Forms.CheckBox
     Friend WithEvents entra As System.Windows.Forms.Button
     Friend WithEvents esci As System.Windows.Forms.Button
 End Class

@@ -11,6 +11,7 @@ Public Class login
         End If
         nome_utente = nome.Text
         dati_utente = nome.Text + " " + cognome.Text
+        modo_docente = docente.Checked
         entrato = True
         Me.Close()
     End Sub
