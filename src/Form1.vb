@@ -59,9 +59,9 @@ Public Class Form1
                 ' as the name it checked.
                 n = check_esistenza_file(FolderBrowserDialog1.SelectedPath, parola, ".jpg", 0)
                 If n = 0 Then
-                    bmpScreenCapture.Save(FolderBrowserDialog1.SelectedPath + "\" + parola + ".jpg", ImageFormat.Jpeg)
+                    bmpScreenCapture.Save(Path.Combine(FolderBrowserDialog1.SelectedPath, parola + ".jpg"), ImageFormat.Jpeg)
                 Else
-                    bmpScreenCapture.Save(FolderBrowserDialog1.SelectedPath + "\" + parola + "_" + Str(n) + "_" + ".jpg", ImageFormat.Jpeg)
+                    bmpScreenCapture.Save(Path.Combine(FolderBrowserDialog1.SelectedPath, parola + "_" + Str(n) + "_" + ".jpg"), ImageFormat.Jpeg)
                     MsgBox("Il File: " + FolderBrowserDialog1.SelectedPath + "\" + parola + ".jpg" + " e' gia' esistente nella cartella selezionata, e' stato Salvato come: " + FolderBrowserDialog1.SelectedPath + "\" + parola + "_" + Str(n) + "_" + ".jpg", MsgBoxStyle.Information, "Info")
                 End If
             Else
