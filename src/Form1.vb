@@ -1134,6 +1134,11 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripStatusLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1.Click
+        ' Mono does not hand a web address to the desktop's browser by itself; xdg-open does.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", "http://www.esercizi-scuola.example")
+            Exit Sub
+        End If
         Process.Start("http://www.esercizi-scuola.example")
     End Sub
 
