@@ -98,6 +98,14 @@ Public MustInherit Class ProvaForm
         Return messaggi
     End Function
 
+    ''' <summary>Answers the folder dialog of Form1 with the test's folder.</summary>
+    Protected Function scegli_cartella(ByVal f As Form1, ByVal dialogo As Form) As Boolean
+        If dialogo.Text <> "Browse For Folder" Then Return False
+        f.FolderBrowserDialog1.SelectedPath = cartella
+        dialogo.DialogResult = DialogResult.OK
+        Return True
+    End Function
+
     ''' <summary>Answers Mono's file dialog: types the path into the file name box and presses Open.</summary>
     Protected Shared Function scegli_file(ByVal dialogo As Form, ByVal perc As String) As Boolean
         If dialogo.Text <> "Open" Then Return False

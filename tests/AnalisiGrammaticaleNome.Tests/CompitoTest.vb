@@ -9,12 +9,7 @@ Public Class CompitoTest
         Dim messaggi As Integer = 0
         For volta As Integer = 1 To 3
             f.ComboBox1.Text = "cane"
-            messaggi += con_risposte(Sub() f.correggi.PerformClick(), Function(m)
-                                                                         If m.Text <> "Browse For Folder" Then Return False
-                                                                         f.FolderBrowserDialog1.SelectedPath = cartella
-                                                                         m.DialogResult = DialogResult.OK
-                                                                         Return True
-                                                                     End Function)
+            messaggi += con_risposte(Sub() f.correggi.PerformClick(), Function(m) scegli_cartella(f, m))
             Assert.Equal("", f.ComboBox1.Text)
         Next
         Assert.Equal({"cane.jpg", "cane_ 1_.jpg", "cane_ 2_.jpg"}, Directory.GetFiles(cartella).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
