@@ -36,11 +36,7 @@ Module Module1
     ''' </summary>
     Public Function cript_file(ByVal path_file As String) As Boolean
         Try
-            Using aes_cript As Aes = Aes.Create()
-                Dim dati As Byte() = File.ReadAllBytes(path_file)
-                dati = aes_cript.CreateEncryptor(chiave, vettore).TransformFinalBlock(dati, 0, dati.Length)
-                File.WriteAllBytes(path_file, dati)
-            End Using
+            File.WriteAllBytes(path_file, trasforma(path_file, True))
         Catch ex As Exception
             Return False
         End Try
@@ -58,11 +54,7 @@ Module Module1
             Return False
         End If
         Try
-            Using aes_cript As Aes = Aes.Create()
-                Dim dati As Byte() = File.ReadAllBytes(path_file)
-                dati = aes_cript.CreateDecryptor(chiave, vettore).TransformFinalBlock(dati, 0, dati.Length)
-                File.WriteAllBytes(path_file_tmp, dati)
-            End Using
+            File.WriteAllBytes(path_file_tmp, trasforma(path_file, False))
             Dim linee As String() = File.ReadAllLines(path_file_tmp)
             If linee.Length = 0 OrElse linee(linee.Length - 1) <> firma Then
                 MsgBox("Il File non e' un esercizio valido", MsgBoxStyle.Information, "Info")
@@ -74,5 +66,16 @@ Module Module1
             Return False
         End Try
         Return True
+    End Function
+
+    ''' <summary>
+    ''' The file's bytes encrypted (cripta) or decrypted with AES and the key of Module1.
+    ''' </summary>
+    Private Function trasforma(ByVal path_file As String, ByVal cripta As Boolean) As Byte()
+        Dim dati As Byte() = File.ReadAllBytes(path_file)
+        Using aes_cript As Aes = Aes.Create()
+            Dim cifratura As ICryptoTransform = If(cripta, aes_cript.CreateEncryptor(chiave, vettore), aes_cript.CreateDecryptor(chiave, vettore))
+            Return cifratura.TransformFinalBlock(dati, 0, dati.Length)
+        End Using
     End Function
 End Module
