@@ -65,6 +65,17 @@ Public MustInherit Class ProvaForm
         Return f
     End Function
 
+    ''' <summary>Starts in teacher mode and opens the file with Modifica Esercizio, which opens the word list.</summary>
+    Protected Function modifica(ByVal perc As String) As Form1
+        Dim f As Form1 = avvia(docente:=True)
+        con_risposte(Sub() f.ModificaToolStripMenuItem.PerformClick(), Function(m) scegli_file(m, perc))
+        Return f
+    End Function
+
+    Protected Shared Function elenco_aperto() As Elenco
+        Return Application.OpenForms.OfType(Of Elenco)().Single()
+    End Function
+
     ''' <summary>
     ''' Runs azione while a timer answers the topmost modal form: risposta first, and what it leaves
     ''' (a MsgBox) is closed with Yes. Returns how many forms were left to that default answer. The

@@ -1,18 +1,5 @@
-Imports Analisi_Grammaticale_Nome.My
-
 Public Class DocenteTest
     Inherits ProvaForm
-
-    ''' <summary>Starts in teacher mode and opens the file with Modifica Esercizio.</summary>
-    Private Function modifica(ByVal perc As String) As Form1
-        Dim f As Form1 = avvia(docente:=True)
-        con_risposte(Sub() f.ModificaToolStripMenuItem.PerformClick(), Function(m) scegli_file(m, perc))
-        Return f
-    End Function
-
-    Private Shared Function parole_in_elenco() As String()
-        Return Application.OpenForms.OfType(Of Elenco)().Single().ListBox1.Items.Cast(Of String)().ToArray()
-    End Function
 
     <Fact>
     Public Sub crea_esercizio_scrive_un_file_con_la_sola_firma_e_apre_l_elenco_vuoto()
@@ -26,7 +13,7 @@ Public Class DocenteTest
                                                                                Return True
                                                                            End Function)
         Assert.Equal({firma_no_cript}, leggi_esercizio(Path.Combine(cartella, "nuovo" + ext)))
-        Assert.Empty(parole_in_elenco())
+        Assert.Empty(elenco_aperto().ListBox1.Items.Cast(Of String)())
         Assert.True(f.InserisciParolaToolStripMenuItem.Available)
         Assert.False(f.correggi.Enabled)
     End Sub
@@ -36,7 +23,7 @@ Public Class DocenteTest
         Dim perc As String = file_esercizio(zebra.Concat(cane).ToArray())
         Dim f As Form1 = modifica(perc)
         Assert.Equal(perc, perc_file)
-        Assert.Equal({"cane", "zebra"}, parole_in_elenco())
+        Assert.Equal({"cane", "zebra"}, elenco_aperto().ListBox1.Items.Cast(Of String)())
         Assert.False(f.correggi.Enabled)
         Assert.False(File.Exists(perc_file_tmp))
     End Sub
@@ -67,7 +54,7 @@ Public Class DocenteTest
         f.InserisciParolaToolStripMenuItem.PerformClick()
         Assert.False(File.Exists(perc_file_tmp))
         Assert.Equal(cane.Concat(gatta).Concat({firma_no_cript}), leggi_esercizio(perc))
-        Assert.Equal({"cane", "gatta"}, parole_in_elenco())
+        Assert.Equal({"cane", "gatta"}, elenco_aperto().ListBox1.Items.Cast(Of String)())
         Assert.Equal("", f.ComboBox1.Text)
     End Sub
 
@@ -90,6 +77,6 @@ Public Class DocenteTest
         Assert.Empty(Application.OpenForms.OfType(Of Elenco)())
         perc_file = file_esercizio(gatta.Concat(cane).ToArray())
         f.ElencoParoleToolStripMenuItem.PerformClick()
-        Assert.Equal({"cane", "gatta"}, parole_in_elenco())
+        Assert.Equal({"cane", "gatta"}, elenco_aperto().ListBox1.Items.Cast(Of String)())
     End Sub
 End Class

@@ -3,17 +3,11 @@ Imports Analisi_Grammaticale_Nome.My
 Public Class ElencoTest
     Inherits ProvaForm
 
-    ''' <summary>The word list as Modifica Esercizio opens it in teacher mode.</summary>
-    Private Function apri_elenco(ByVal perc As String) As Elenco
-        Dim f As Form1 = avvia(docente:=True)
-        con_risposte(Sub() f.ModificaToolStripMenuItem.PerformClick(), Function(m) scegli_file(m, perc))
-        Return Application.OpenForms.OfType(Of Elenco)().Single()
-    End Function
-
     <Fact>
     Public Sub elimina_parola_toglie_il_suo_record_e_lascia_intere_le_altre()
         Dim perc As String = file_esercizio(cane.Concat(gatta).Concat(zebra).ToArray())
-        Dim elenco As Elenco = apri_elenco(perc)
+        modifica(perc)
+        Dim elenco As Elenco = elenco_aperto()
         elenco.ListBox1.SelectedItem = "gatta"
         Assert.Equal(1, con_risposte(Sub() elenco.EliminaParolaToolStripMenuItem.PerformClick()))
         Assert.Equal(cane.Concat(zebra).Concat({firma_no_cript}), leggi_esercizio(perc))
@@ -23,7 +17,8 @@ Public Class ElencoTest
     <Fact>
     Public Sub elimina_parola_senza_scelta_o_con_record_incompleto_lascia_il_file()
         Dim perc As String = file_esercizio(cane.Concat({"gatta", "0", "2", "1"}).ToArray())
-        Dim elenco As Elenco = apri_elenco(perc)
+        modifica(perc)
+        Dim elenco As Elenco = elenco_aperto()
         Dim prima As Byte() = File.ReadAllBytes(perc)
         Assert.Equal(1, con_risposte(Sub() elenco.EliminaParolaToolStripMenuItem.PerformClick()))
         elenco.ListBox1.SelectedItem = "gatta"
