@@ -30,12 +30,14 @@ Public Class ElencoTest
     Public Sub il_carattere_resta_tra_5_e_25()
         Dim elenco As Elenco = MyProject.Forms.Elenco
         elenco.Show()
+        Dim altezza As Integer = elenco.ListBox1.ItemHeight
         Assert.Equal(1, con_risposte(Sub()
                                          For volta As Integer = 1 To 14
                                              elenco.CarattereToolStripMenuItem.PerformClick()
                                          Next
                                      End Sub))
         Assert.Equal(25.0F, elenco.ListBox1.Font.Size)
+        Assert.True(elenco.ListBox1.ItemHeight > altezza)
         Assert.Equal(1, con_risposte(Sub()
                                          For volta As Integer = 1 To 21
                                              elenco.CarattereToolStripMenuItem1.PerformClick()
