@@ -159,7 +159,9 @@ Public Class Form1
             End If
         Catch ex As Exception
             MsgBox("File non Creato, operazione annullata " + ex.Message, MsgBoxStyle.Information, "Info")
-            Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc + "\" + nome_file, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            If My.Computer.FileSystem.FileExists(perc + "\" + nome_file) Then
+                Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(perc + "\" + nome_file, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            End If
             Return "no_creato"
 
         End Try

@@ -4,19 +4,33 @@ Public Class DocenteTest
     <Fact>
     Public Sub crea_esercizio_scrive_un_file_con_la_sola_firma_e_apre_l_elenco_vuoto()
         Dim f As Form1 = avvia(docente:=True)
-        con_risposte(Sub() f.CreaEsercizioToolStripMenuItem.PerformClick(), Function(m)
-                                                                               If scegli_cartella(f, m) Then Return True
-                                                                               Dim nome = controlli(m).OfType(Of TextBox)().FirstOrDefault()
-                                                                               If nome Is Nothing Then Return False
-                                                                               nome.Text = "nuovo"
-                                                                               m.DialogResult = DialogResult.OK
-                                                                               Return True
-                                                                           End Function)
+        Assert.Equal(0, crea(f, "nuovo"))
         Assert.Equal({firma_no_cript}, leggi_esercizio(Path.Combine(cartella, "nuovo" + ext)))
         Assert.Empty(elenco_aperto().ListBox1.Items.Cast(Of String)())
         Assert.True(f.InserisciParolaToolStripMenuItem.Available)
         Assert.False(f.correggi.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub crea_esercizio_che_non_riesce_lo_dice_e_non_apre_l_elenco()
+        Dim f As Form1 = avvia(docente:=True)
+        ' The folder "nomi 12" does not exist, so the file cannot be created.
+        Assert.Equal(1, crea(f, "nomi 12/3"))
+        Assert.Empty(Directory.GetFileSystemEntries(cartella))
+        Assert.Empty(Application.OpenForms.OfType(Of Elenco)())
+    End Sub
+
+    ''' <summary>Crea Esercizio in the test's folder with the given name; returns the messages shown.</summary>
+    Private Function crea(ByVal f As Form1, ByVal nome_file As String) As Integer
+        Return con_risposte(Sub() f.CreaEsercizioToolStripMenuItem.PerformClick(), Function(m)
+                                                                                      If scegli_cartella(f, m) Then Return True
+                                                                                      Dim nome = controlli(m).OfType(Of TextBox)().FirstOrDefault()
+                                                                                      If nome Is Nothing Then Return False
+                                                                                      nome.Text = nome_file
+                                                                                      m.DialogResult = DialogResult.OK
+                                                                                      Return True
+                                                                                  End Function)
+    End Function
 
     <Fact>
     Public Sub modifica_esercizio_apre_il_file_e_l_elenco_delle_parole()
