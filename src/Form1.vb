@@ -634,7 +634,8 @@ Public Class Form1
                             ReDim Preserve array_file(-1 + array_file.Length + 1)
                             array_file(array_file.Length - 1) = campo
                         Else
-                            sw.WriteLine("0")
+                            campo = "0"
+                            sw.WriteLine(campo)
                             ReDim Preserve array_file(-1 + array_file.Length + 1)
                             array_file(array_file.Length - 1) = campo
                         End If
@@ -653,7 +654,8 @@ Public Class Form1
                             ReDim Preserve array_file(-1 + array_file.Length + 1)
                             array_file(array_file.Length - 1) = campo
                         Else
-                            sw.WriteLine("0")
+                            campo = "0"
+                            sw.WriteLine(campo)
                             ReDim Preserve array_file(-1 + array_file.Length + 1)
                             array_file(array_file.Length - 1) = campo
                         End If
@@ -761,6 +763,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
+            MsgBox("Parola non Inserita, operazione annullata " + ex.Message, MsgBoxStyle.Information, "Info")
             Return False
         End Try
 
