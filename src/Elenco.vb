@@ -68,8 +68,8 @@ Public Class Elenco
         Dim array_file_new() As String
         Dim esci As Boolean = False
 
-        'elimina la parola, sostituendola con ""
-        For i As Int64 = 0 To array_file.Length - 1
+        'elimina la parola, sostituendola con "": solo la prima riga di ogni blocco e' una parola
+        For i As Int64 = 0 To array_file.Length - 1 Step 10
             If parola = array_file(i) Then
                 ' The whole ten-line block, from i to i + 9, must fit in the array; otherwise
                 ' nothing is written and the files stay as they are.
@@ -77,6 +77,8 @@ Public Class Elenco
                     For ii As Integer = i To i + 9
                         array_file(ii) = ""
                     Next
+                    'una sola parola: l'array cala di un blocco
+                    Exit For
                 Else
                     MsgBox("Numero delle parole di backup errato, Fine Lavoro!!", MsgBoxStyle.Information, "Info")
                     esci = True

@@ -471,9 +471,9 @@ Public Class Form1
                 MsgBox("File Vuoto,Operazione Annullata", MsgBoxStyle.Information, "Info")
                 Exit Sub
             End If
-            ' Finds the word's line by exact text match. If there is no match, i stays 0 and the
-            ' first record in the file is used.
-            For j = 0 To array_file.Length - 1
+            ' Finds the word's record by exact text match on the first line of each record. If
+            ' there is no match, i stays 0 and the first record in the file is used.
+            For j = 0 To array_file.Length - 1 Step 10
                 If (parola = array_file(j)) Then
                     i = j
                     Exit For
@@ -1256,9 +1256,9 @@ Public Class Form1
     End Sub
 
     Private Sub ComboBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyDown
-        ' Enter inserts a word only in the free-text ComboBox style and only when some text has
-        ' been typed.
-        If ComboBox1.DropDownStyle = ComboBoxStyle.Simple And ComboBox1.Text <> "" Then
+        ' Enter inserts a word only in the free-text ComboBox style, only when some text has
+        ' been typed and only while Inserisci Parola is offered (teacher mode, not Compito).
+        If ComboBox1.DropDownStyle = ComboBoxStyle.Simple And ComboBox1.Text <> "" And InserisciParolaToolStripMenuItem.Available Then
             If e.KeyCode = Keys.Enter Then
                 pre_ins_parola()
                 default_obj()

@@ -15,6 +15,19 @@ Public Class ElencoTest
     End Sub
 
     <Fact>
+    Public Sub elimina_parola_toglie_un_solo_record_anche_se_la_parola_torna_nel_file()
+        ' "1" is also cane's singolare line, and stands twice as a word.
+        Dim uno As String() = {"1", "0", "2", "1", "1", "1", "0", "0", "0", "1"}
+        Dim perc As String = file_esercizio(cane.Concat(uno).Concat(uno).ToArray())
+        modifica(perc)
+        Dim elenco As Elenco = elenco_aperto()
+        elenco.ListBox1.SelectedItem = "1"
+        Assert.Equal(1, con_risposte(Sub() elenco.EliminaParolaToolStripMenuItem.PerformClick()))
+        Assert.Equal(cane.Concat(uno).Concat({firma_no_cript}), leggi_esercizio(perc))
+        Assert.Equal({"1", "cane"}, elenco.ListBox1.Items.Cast(Of String)())
+    End Sub
+
+    <Fact>
     Public Sub elimina_parola_senza_scelta_o_con_record_incompleto_lascia_il_file()
         Dim perc As String = file_esercizio(cane.Concat({"gatta", "0", "2", "1"}).ToArray())
         modifica(perc)

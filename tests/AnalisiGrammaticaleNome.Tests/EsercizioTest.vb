@@ -11,17 +11,22 @@ Public Class EsercizioTest
         Return f
     End Function
 
-    <Fact>
-    Public Sub esercizio_riempie_l_elenco_ordinato_e_le_risposte_giuste_danno_9_in_verde()
-        Dim f As Form1 = apri(file_esercizio(zebra.Concat(cane).Concat(gatta).ToArray()))
-        Assert.Equal({"cane", "gatta", "zebra"}, f.ComboBox1.Items.Cast(Of String)())
-        Assert.Equal("cane", f.ComboBox1.Text)
+    ''' <summary>Gives cane's answers (comune di animale, not alterato, not composto, concreto) and corrects them.</summary>
+    Private Sub correggi_le_risposte_giuste_per_cane(ByVal f As Form1)
         f.annulla_proprio.PerformClick()
         f.RadioButton5.Checked = True
         f.RadioButton11.Checked = True
         f.noncomposto.PerformClick()
         f.concreto.PerformClick()
         f.correggi.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub esercizio_riempie_l_elenco_ordinato_e_le_risposte_giuste_danno_9_in_verde()
+        Dim f As Form1 = apri(file_esercizio(zebra.Concat(cane).Concat(gatta).ToArray()))
+        Assert.Equal({"cane", "gatta", "zebra"}, f.ComboBox1.Items.Cast(Of String)())
+        Assert.Equal("cane", f.ComboBox1.Text)
+        correggi_le_risposte_giuste_per_cane(f)
         Assert.Equal("9", f.punteggio.Text)
         For Each scelta As Control In {f.RadioButton5, f.singolare, f.maschile, f.primitivo, f.RadioButton11, f.noncomposto, f.concreto, f.individuale}
             Assert.Equal(Color.LightGreen, scelta.BackColor)
@@ -72,6 +77,26 @@ Public Class EsercizioTest
         Assert.Equal("", f.punteggio.Text)
         Assert.Equal(Color.LightGreen, f.singolare.BackColor)
         Assert.Equal(Color.DarkGray, f.plurale.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub una_parola_uguale_a_una_riga_di_un_altro_record_e_corretta_col_suo_record()
+        ' "1" is also cane's singolare line, which comes first in the file.
+        Dim f As Form1 = apri(file_esercizio(cane.Concat({"1", "0", "2", "1", "1", "1", "0", "0", "0", "1"}).ToArray()))
+        Assert.Equal("1", f.ComboBox1.Text)
+        correggi_le_risposte_giuste_per_cane(f)
+        Assert.Equal("9", f.punteggio.Text)
+    End Sub
+
+    <Fact>
+    Public Sub invio_in_compito_non_scrive_nell_esercizio_aperto()
+        Dim perc As String = file_esercizio(cane)
+        Dim f As Form1 = apri(perc)
+        Dim prima As Byte() = File.ReadAllBytes(perc)
+        f.CompitoToolStripMenuItem.PerformClick()
+        f.ComboBox1.Text = "gatta"
+        chiama(f.ComboBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal(prima, File.ReadAllBytes(perc))
     End Sub
 
     <Fact>
