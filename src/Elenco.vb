@@ -39,9 +39,7 @@ Public Class Elenco
         ' element is never listed.
         If Not array_file.Length = 1 Then
             For i As Int64 = 0 To array_file.Length - 2
-                Dim linea As String
                 ' carica tutte le parole nell'elenco
-                linea = array_file(i)
                 ListBox1.Items.Add(array_file(i))
                 ' Together with the loop's own step, i advances by 10, so only the first line of
                 ' each ten-line block is listed; with 30 lines the nouns come from indices 0, 10

@@ -593,7 +593,7 @@ Public Class Form1
         Dim sw As StreamWriter
         Dim campo As String
         Dim i As Long
-        Dim nnn As Integer
+        Dim n_campo As Integer
         Try
             sw = New StreamWriter(path_file_tmp)
             campo = "Default"
@@ -606,8 +606,8 @@ Public Class Form1
                 Next
             End If
 
-            For nnn = 1 To 11
-                Select Case nnn
+            For n_campo = 1 To 11
+                Select Case n_campo
                     Case 1
                         campo = parola
                         sw.WriteLine(campo)
@@ -631,12 +631,12 @@ Public Class Form1
                             ' The new upper bound is the old Length, so the array grows by exactly
                             ' one. For example, a length of 21 becomes ReDim(21), giving a length
                             ' of 22.
-                            ReDim Preserve array_file(-1 + array_file.Length + 1)
+                            ReDim Preserve array_file(array_file.Length)
                             array_file(array_file.Length - 1) = campo
                         Else
                             campo = "0"
                             sw.WriteLine(campo)
-                            ReDim Preserve array_file(-1 + array_file.Length + 1)
+                            ReDim Preserve array_file(array_file.Length)
                             array_file(array_file.Length - 1) = campo
                         End If
                     Case 3 'comune
@@ -651,12 +651,12 @@ Public Class Form1
                                 campo = "3"
                             End If
                             sw.WriteLine(campo)
-                            ReDim Preserve array_file(-1 + array_file.Length + 1)
+                            ReDim Preserve array_file(array_file.Length)
                             array_file(array_file.Length - 1) = campo
                         Else
                             campo = "0"
                             sw.WriteLine(campo)
-                            ReDim Preserve array_file(-1 + array_file.Length + 1)
+                            ReDim Preserve array_file(array_file.Length)
                             array_file(array_file.Length - 1) = campo
                         End If
                     Case 4 'singolare
@@ -666,7 +666,7 @@ Public Class Form1
                             campo = "0"
                         End If
                         sw.WriteLine(campo)
-                        ReDim Preserve array_file(-1 + array_file.Length + 1)
+                        ReDim Preserve array_file(array_file.Length)
                         array_file(array_file.Length - 1) = campo
                     Case 5 'maschile
                         If var_maschile Then
@@ -675,7 +675,7 @@ Public Class Form1
                             campo = "0"
                         End If
                         sw.WriteLine(campo)
-                        ReDim Preserve array_file(-1 + array_file.Length + 1)
+                        ReDim Preserve array_file(array_file.Length)
                         array_file(array_file.Length - 1) = campo
 
                     Case 6 'primitivo
@@ -685,7 +685,7 @@ Public Class Form1
                             campo = "0"
                         End If
                         sw.WriteLine(campo)
-                        ReDim Preserve array_file(-1 + array_file.Length + 1)
+                        ReDim Preserve array_file(array_file.Length)
                         array_file(array_file.Length - 1) = campo
 
                     ' If none of RadioButton7 to RadioButton11 is checked, campo keeps the value
@@ -707,7 +707,7 @@ Public Class Form1
                             campo = "0"
                         End If
                         sw.WriteLine(campo)
-                        ReDim Preserve array_file(-1 + array_file.Length + 1)
+                        ReDim Preserve array_file(array_file.Length)
                         array_file(array_file.Length - 1) = campo
 
                     Case 8 'composto
@@ -717,7 +717,7 @@ Public Class Form1
                             campo = "0"
                         End If
                         sw.WriteLine(campo)
-                        ReDim Preserve array_file(-1 + array_file.Length + 1)
+                        ReDim Preserve array_file(array_file.Length)
                         array_file(array_file.Length - 1) = campo
 
                     Case 9 'astratto
@@ -727,7 +727,7 @@ Public Class Form1
                             campo = "0"
                         End If
                         sw.WriteLine(campo)
-                        ReDim Preserve array_file(-1 + array_file.Length + 1)
+                        ReDim Preserve array_file(array_file.Length)
                         array_file(array_file.Length - 1) = campo
 
                     Case 10 'individuale
@@ -737,7 +737,7 @@ Public Class Form1
                             campo = "0"
                         End If
                         sw.WriteLine(campo)
-                        ReDim Preserve array_file(-1 + array_file.Length + 1)
+                        ReDim Preserve array_file(array_file.Length)
                         array_file(array_file.Length - 1) = campo
 
 
@@ -745,7 +745,7 @@ Public Class Form1
                         'firma
                         campo = firma_no_cript
                         sw.WriteLine(campo)
-                        ReDim Preserve array_file(-1 + array_file.Length + 1)
+                        ReDim Preserve array_file(array_file.Length)
                         array_file(array_file.Length - 1) = campo
 
                 End Select
@@ -836,11 +836,9 @@ Public Class Form1
     End Sub
     Private Sub popola_combo(ByRef array_file() As String)
         Dim i As Long
-        Dim parola As String
         ' Steps over whole ten-line records, starting at each word. The bound of Length - 2 leaves
         ' out the final firma_no_cript line.
         For i = 0 To array_file.Length - 2 Step 10
-            parola = array_file(i)
             ComboBox1.Items.Add(array_file(i))
         Next
     End Sub
